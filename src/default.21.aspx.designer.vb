@@ -639,13 +639,5 @@ Partial Public Class admin_systemsettings_default_aspx
         Return literal
     End Function
 
-    <DebuggerNonUserCode>
-    Private Function __BuildControl__control701() As ListItem
-        Dim item As New ListItem()
-        item.Value = "True"
-        item.Text = "Yes"
-        Return item
-    End Function
-
 End Class
 End Namespace

@@ -5,6 +5,7 @@ Namespace ASP
     <System.Runtime.CompilerServices.CompilerGlobalScope()>
     Partial Public Class admin_systemsettings_default_aspx
         Inherits Global.admin_systemsettings_default
+        Implements System.Web.SessionState.IRequiresSessionState
 
         Private Shared __initialized As Boolean
         Private Shared __stringResource As Object
@@ -60,19 +61,19 @@ Namespace ASP
             Return result
         End Function
 
-        Private Sub __PageInspector_SetTraceData(ByVal parameters As Object())
+        Private Sub __PageInspector_SetTraceData(ByVal ParamArray parameters As Object())
             If __PageInspector_SetTraceDataMethod IsNot Nothing Then
                 __PageInspector_SetTraceDataMethod.Invoke(Nothing, parameters)
             End If
         End Sub
 
-        Private Sub __PageInspector_BeginRenderTracing(ByVal parameters As Object())
+        Private Sub __PageInspector_BeginRenderTracing(ByVal ParamArray parameters As Object())
             If __PageInspector_BeginRenderTracingMethod IsNot Nothing Then
                 __PageInspector_BeginRenderTracingMethod.Invoke(Nothing, parameters)
             End If
         End Sub
 
-        Private Sub __PageInspector_EndRenderTracing(ByVal parameters As Object())
+        Private Sub __PageInspector_EndRenderTracing(ByVal ParamArray parameters As Object())
             If __PageInspector_EndRenderTracingMethod IsNot Nothing Then
                 __PageInspector_EndRenderTracingMethod.Invoke(Nothing, parameters)
             End If
