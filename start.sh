@@ -6,6 +6,8 @@ cd "$(dirname "$0")"
 ROOT=$PWD PORT=${PORT:-8080} FCGI=${FCGI_PORT:-9000}
 
 need=()
+command -v curl >/dev/null || need+=(curl)
+command -v npm >/dev/null || need+=(npm)
 for p in mono-runtime mono-devel libmono-system-web4.0-cil mono-fastcgi-server4 nginx-light chromium chromium-driver; do
     dpkg -s "$p" >/dev/null 2>&1 || need+=("$p")
 done
