@@ -74,6 +74,22 @@ Public Class ScreenForm
         Return New ScreenForm(client, client.PostAsync(PagePath, body).Result)
     End Function
 
+    ' Writes src/App_Data/SystemSettings.xml back as the last commit holds it (the seed policies only).
+    Public Shared Sub RestoreShippedStore()
+        Dim root As New IO.DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory)
+        While Not IO.File.Exists(IO.Path.Combine(root.FullName, "src", "App_Data", "SystemSettings.xml"))
+            root = root.Parent
+        End While
+        Dim git As New Diagnostics.ProcessStartInfo("git", "show HEAD:src/App_Data/SystemSettings.xml") With {
+            .WorkingDirectory = root.FullName, .UseShellExecute = False, .RedirectStandardOutput = True}
+        Using shown = Diagnostics.Process.Start(git), copy As New IO.MemoryStream()
+            shown.StandardOutput.BaseStream.CopyTo(copy)
+            shown.WaitForExit()
+            Assert.Equal(0, shown.ExitCode)
+            IO.File.WriteAllBytes(IO.Path.Combine(root.FullName, "src", "App_Data", "SystemSettings.xml"), copy.ToArray())
+        End Using
+    End Sub
+
     Private Shared Function Attr(tag As String, name As String) As String
         Dim m As Match = Regex.Match(tag, "\s" & name & "=""([^""]*)""", RegexOptions.IgnoreCase)
         Return If(m.Success, WebUtility.HtmlDecode(m.Groups(1).Value), Nothing)

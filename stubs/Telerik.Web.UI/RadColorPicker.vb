@@ -1,7 +1,7 @@
 ' Stand-in for the Telerik control suite (Telerik.Web.UI), which no registry here serves: RadColorPicker.
 Namespace Telerik.Web.UI
 
-    ''' <summary>A span holding an input type=color that shows and posts SelectedColor; Preset is kept only.</summary>
+    ''' <summary>A span holding an input type=color that shows and posts SelectedColor; Preset is rendered as data-preset.</summary>
     Public Class RadColorPicker
         Inherits RadWebControl
         Implements IPostBackDataHandler
@@ -29,6 +29,11 @@ Namespace Telerik.Web.UI
             End Get
         End Property
 
+        Protected Overrides Sub AddAttributesToRender(writer As HtmlTextWriter)
+            MyBase.AddAttributesToRender(writer)
+            AddData(writer, "preset", Preset.ToString())
+        End Sub
+
         Protected Overrides Sub RenderContents(writer As HtmlTextWriter)
             Dim c = SelectedColor
             writer.AddAttribute(HtmlTextWriterAttribute.Type, "color")
@@ -50,8 +55,29 @@ Namespace Telerik.Web.UI
         End Sub
     End Class
 
+    ''' <summary>Default and the palettes the page offers (BaseColorPalette, BackgroundColorPalette items).</summary>
     Public Enum ColorPreset
         [Default]
+        Apex
+        Aspect
+        Civic
+        Concourse
+        Equity
+        Flow
+        Foundry
+        Median
+        Metro
+        [Module]
+        Office
+        Opulent
+        Oriel
+        Origin
+        Paper
+        Solstice
+        Technic
+        Trek
+        Urban
+        Verve
     End Enum
 
 End Namespace
