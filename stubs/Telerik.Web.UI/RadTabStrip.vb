@@ -6,26 +6,12 @@ Namespace Telerik.Web.UI
     ''' same index in the multipage named by MultiPageID. The selected index posts back in a hidden input.
     ''' </summary>
     Public Class RadTabStrip
-        Inherits RadWebControl
-        Implements IPostBackDataHandler
-
-        Public Sub New()
-            MyBase.New(HtmlTextWriterTag.Div)
-        End Sub
+        Inherits SelectedIndexControl
 
         Public ReadOnly Property Tabs As New RadTabCollection()
         Public Property Orientation As TabStripOrientation
         Public Property MultiPageID As String = ""
         Public Property CausesValidation As Boolean = True
-
-        Public Property SelectedIndex As Integer
-            Get
-                Return CInt(If(ViewState("SelectedIndex"), 0))
-            End Get
-            Set(value As Integer)
-                ViewState("SelectedIndex") = value
-            End Set
-        End Property
 
         Protected Overrides ReadOnly Property ClientKind As String
             Get
@@ -40,7 +26,7 @@ Namespace Telerik.Web.UI
         End Sub
 
         Protected Overrides Sub RenderContents(writer As HtmlTextWriter)
-            HiddenState.Render(writer, UniqueID, SelectedIndex)
+            MyBase.RenderContents(writer)
             writer.AddAttribute(HtmlTextWriterAttribute.Class, "rad-tabs")
             writer.RenderBeginTag(HtmlTextWriterTag.Ul)
             For i = 0 To Tabs.Count - 1
@@ -50,15 +36,6 @@ Namespace Telerik.Web.UI
                 writer.RenderEndTag()
             Next
             writer.RenderEndTag()
-        End Sub
-
-        Private Function LoadPostData(postDataKey As String, postCollection As NameValueCollection) As Boolean Implements IPostBackDataHandler.LoadPostData
-            Dim index As Integer
-            If Integer.TryParse(postCollection(postDataKey), index) Then SelectedIndex = index
-            Return False
-        End Function
-
-        Private Sub RaisePostDataChangedEvent() Implements IPostBackDataHandler.RaisePostDataChangedEvent
         End Sub
     End Class
 
@@ -78,10 +55,26 @@ Namespace Telerik.Web.UI
 
     ''' <summary>A div of RadPageViews; only the one at SelectedIndex is shown. The index posts back in a hidden input.</summary>
     Public Class RadMultiPage
+        Inherits SelectedIndexControl
+
+        Protected Overrides ReadOnly Property ClientKind As String
+            Get
+                Return "multipage"
+            End Get
+        End Property
+
+        Friend Function IndexOfPageView(view As RadPageView) As Integer
+            Return Controls.OfType(Of RadPageView)().ToList().IndexOf(view)
+        End Function
+
+    End Class
+
+    ''' <summary>A control whose selected index posts back in a hidden input (before its children).</summary>
+    Public MustInherit Class SelectedIndexControl
         Inherits RadWebControl
         Implements IPostBackDataHandler
 
-        Public Sub New()
+        Protected Sub New()
             MyBase.New(HtmlTextWriterTag.Div)
         End Sub
 
@@ -93,16 +86,6 @@ Namespace Telerik.Web.UI
                 ViewState("SelectedIndex") = value
             End Set
         End Property
-
-        Protected Overrides ReadOnly Property ClientKind As String
-            Get
-                Return "multipage"
-            End Get
-        End Property
-
-        Friend Function IndexOfPageView(view As RadPageView) As Integer
-            Return Controls.OfType(Of RadPageView)().ToList().IndexOf(view)
-        End Function
 
         Protected Overrides Sub RenderContents(writer As HtmlTextWriter)
             HiddenState.Render(writer, UniqueID, SelectedIndex)
