@@ -58,14 +58,19 @@ Public Class ClientScriptTests
     <Fact>
     Public Sub PasswordComplexityShowsItsFieldsAndOnlyTheirValidatorsCheck()
         ShowTab("Password Options")
-        driver.FindElement(By.Id("AutoHidePasswords")).Clear()
-        driver.FindElement(By.Id("HidePasswordsRadioButton_1")).Click()
-        Assert.True(driver.FindElement(By.Id("HP_Complexity")).Displayed)
-        Assert.False(driver.FindElement(By.Id("HP_SetTime")).Displayed)
-        driver.FindElement(By.Id("VeryPoorComplexity")).Clear()
-        Dim message As String = SaveRefusal()
-        Assert.Contains("Very Poor Password Complexity is a required field", message)
-        Assert.DoesNotContain("Set Time is a required field", message)
+        ' Neither an empty nor a bad value left in the hidden Set Time box stops Save.
+        For Each setTime In {"", "ten"}
+            driver.FindElement(By.Id("HidePasswordsRadioButton_0")).Click()
+            driver.FindElement(By.Id("AutoHidePasswords")).Clear()
+            driver.FindElement(By.Id("AutoHidePasswords")).SendKeys(setTime)
+            driver.FindElement(By.Id("HidePasswordsRadioButton_1")).Click()
+            Assert.True(driver.FindElement(By.Id("HP_Complexity")).Displayed)
+            Assert.False(driver.FindElement(By.Id("HP_SetTime")).Displayed)
+            driver.FindElement(By.Id("VeryPoorComplexity")).Clear()
+            Dim message As String = SaveRefusal()
+            Assert.Contains("Very Poor Password Complexity is a required field", message)
+            Assert.DoesNotContain("Set Time", message)
+        Next
     End Sub
 
     <Fact>

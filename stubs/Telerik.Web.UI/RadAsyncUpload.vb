@@ -93,14 +93,12 @@ Namespace Telerik.Web.UI
                 If keys(i) <> UniqueID & "$file" OrElse posted.ContentLength = 0 Then Continue For
                 Dim name = Path.GetFileName(posted.FileName)
                 If name = "" OrElse Not IsAllowed(name) Then Continue For
-                Dim savedPath As String = Nothing
                 If TargetFolder <> "" Then
                     Dim folder = MapFolder(TargetFolder)
                     Directory.CreateDirectory(folder)
-                    savedPath = Path.Combine(folder, name)
-                    posted.SaveAs(savedPath)
+                    posted.SaveAs(Path.Combine(folder, name))
                 End If
-                UploadedFiles.Add(New UploadedFile(posted, name, savedPath))
+                UploadedFiles.Add(New UploadedFile(name))
             Next
             Return False
         End Function
@@ -118,39 +116,12 @@ Namespace Telerik.Web.UI
     End Class
 
     Public Class UploadedFile
-        Private ReadOnly _posted As HttpPostedFile
-        Private ReadOnly _savedPath As String
-
-        Friend Sub New(posted As HttpPostedFile, fileName As String, savedPath As String)
-            _posted = posted
+        Friend Sub New(fileName As String)
             Me.FileName = fileName
-            _savedPath = savedPath
         End Sub
 
         ''' <summary>The file's name (without the client's folder).</summary>
         Public ReadOnly Property FileName As String
-
-        Public ReadOnly Property ContentLength As Long
-            Get
-                Return _posted.ContentLength
-            End Get
-        End Property
-
-        Public Function GetName() As String
-            Return FileName
-        End Function
-
-        Public Function GetExtension() As String
-            Return Path.GetExtension(FileName)
-        End Function
-
-        Public Sub SaveAs(fileName As String, Optional overwrite As Boolean = True)
-            If _savedPath Is Nothing Then
-                _posted.SaveAs(fileName)
-            ElseIf Not String.Equals(Path.GetFullPath(fileName), Path.GetFullPath(_savedPath), StringComparison.OrdinalIgnoreCase) Then
-                File.Copy(_savedPath, fileName, overwrite)
-            End If
-        End Sub
     End Class
 
 End Namespace

@@ -3,11 +3,10 @@ Namespace Telerik.Web.UI
 
     ''' <summary>
     ''' A button. A click calls the global function named by OnClientClicked with (sender, args), then, when
-    ''' AutoPostBack (the default), posts back to the button, which raises Click.
+    ''' AutoPostBack (the default), posts the page back.
     ''' </summary>
     Public Class RadButton
         Inherits RadWebControl
-        Implements IPostBackEventHandler
 
         Public Sub New()
             MyBase.New(HtmlTextWriterTag.Button)
@@ -25,8 +24,6 @@ Namespace Telerik.Web.UI
         Public Property AutoPostBack As Boolean = True
         Public Property CausesValidation As Boolean = True
         Public Property OnClientClicked As String = ""
-
-        Public Event Click As EventHandler
 
         Protected Overrides ReadOnly Property ClientKind As String
             Get
@@ -49,11 +46,6 @@ Namespace Telerik.Web.UI
 
         Protected Overrides Sub RenderContents(writer As HtmlTextWriter)
             writer.WriteEncodedText(Text)
-        End Sub
-
-        Private Sub RaisePostBackEvent(eventArgument As String) Implements IPostBackEventHandler.RaisePostBackEvent
-            If CausesValidation Then Page.Validate()
-            RaiseEvent Click(Me, EventArgs.Empty)
         End Sub
     End Class
 

@@ -3,7 +3,7 @@
 // whose element has that id (elements marked data-rad="kind"), or null.
 (function () {
     if (window.$find && window.$find.standIn) return;
-    var objects = {}, kinds = {}, loadHandlers = [], posting = false;
+    var objects = {}, kinds = {}, posting = false;
 
     function data(el, name) { return el.getAttribute('data-' + name) || ''; }
     function call(name, sender, args) { if (name && typeof window[name] === 'function') window[name](sender, args); }
@@ -35,7 +35,7 @@
         if (objects[id]) return objects[id];
         var el = document.getElementById(id);
         if (!el || !data(el, 'rad')) return null;
-        var o = { get_id: function () { return id; }, get_element: function () { return el; } };
+        var o = {};
         objects[id] = o;
         if (kinds[data(el, 'rad')]) kinds[data(el, 'rad')](el, o);
         return o;
@@ -47,16 +47,11 @@
     };
 
     kinds.combobox = function (el, o) {
-        o.get_value = function () { return el.value; };
-        o.get_text = function () { var option = el.options[el.selectedIndex]; return option ? option.text : ''; };
-        o.enable = function () { el.disabled = false; };
-        o.disable = function () { el.disabled = true; };
         if (data(el, 'autopostback')) el.addEventListener('change', function () { post(data(el, 'uid'), ''); });
     };
 
     kinds.tabstrip = function (el, o) {
         var tabs = el.getElementsByTagName('li'), state = hiddenState(el);
-        o.get_selectedIndex = function () { return parseInt(state.value, 10) || 0; };
         o.set_selectedIndex = function (index) {
             for (var i = 0; i < tabs.length; i++) tabs[i].className = i === index ? 'rad-tab rad-tab-selected' : 'rad-tab';
             state.value = index;
@@ -70,7 +65,6 @@
 
     kinds.multipage = function (el, o) {
         var state = hiddenState(el);
-        o.get_selectedIndex = function () { return parseInt(state.value, 10) || 0; };
         o.set_selectedIndex = function (index) {
             children(el, function (c) { return data(c, 'rad') === 'pageview'; }).forEach(function (view, i) {
                 view.style.display = i === index ? '' : 'none';
@@ -80,9 +74,6 @@
     };
 
     kinds.button = function (el, o) {
-        o.get_text = function () { return el.textContent; };
-        o.set_text = function (text) { el.textContent = text; };
-        o.set_enabled = function (enabled) { el.disabled = !enabled; };
         el.addEventListener('click', function () {
             call(data(el, 'onclientclicked'), o, {});
             if (data(el, 'autopostback')) post(data(el, 'uid'), '');
@@ -134,53 +125,26 @@
                 call(data(el, 'onremoved'), o, fileArgs(name));
             });
         }
-        o.deleteFileInputAt = function (index) { var row = rows()[index]; if (row) clear(row); };
         wire(rows()[0]);
     };
 
-    kinds.colorpicker = function (el, o) {
-        var input = el.querySelector('input');
-        o.get_selectedColor = function () { return input.value; };
-        o.set_selectedColor = function (color) { input.value = color; };
-    };
-
-    kinds.editor = function (el, o) {
-        o.get_html = function () { return el.value; };
-        o.set_html = function (html) { el.value = html; };
-    };
-
     kinds.imagegallery = function (el, o) {
-        var thumbs = el.getElementsByTagName('img'), current = -1;
+        var thumbs = el.getElementsByTagName('img');
         o.get_items = function () {
-            return Array.prototype.map.call(thumbs, function (img, i) {
-                return {
-                    get_index: function () { return i; },
-                    get_name: function () { return data(img, 'name'); },
-                    get_imageUrl: function () { return img.getAttribute('src'); }
-                };
+            return Array.prototype.map.call(thumbs, function (img) {
+                return { get_name: function () { return data(img, 'name'); } };
             });
         };
-        o.get_currentItemIndex = function () { return current; };
         o.set_currentItemIndex = function (index) {
-            current = index;
             for (var i = 0; i < thumbs.length; i++) thumbs[i].className = i === index ? 'rad-thumb rad-thumb-selected' : 'rad-thumb';
         };
-        o.navigateTo = function (index) {
-            var cancel = false;
-            call(data(el, 'onnavigating'), o, {
-                get_itemIndex: function () { return index; },
-                set_cancel: function (value) { cancel = !!value; }
-            });
-            if (!cancel) o.set_currentItemIndex(index);
-        };
         Array.prototype.forEach.call(thumbs, function (img, i) {
-            img.addEventListener('click', function () { o.navigateTo(i); });
+            img.addEventListener('click', function () {
+                call(data(el, 'onnavigating'), o, { get_itemIndex: function () { return i; } });
+                o.set_currentItemIndex(i);
+            });
         });
     };
-
-    /* Sys.Application.add_load(handler) and a global pageLoad() run once the controls are set up, as MS AJAX does. */
-    window.Sys = window.Sys || {};
-    Sys.Application = Sys.Application || { add_load: function (handler) { loadHandlers.push(handler); } };
 
     var style = document.createElement('style');
     style.textContent =
@@ -193,8 +157,7 @@
 
     function init() {
         Array.prototype.forEach.call(document.querySelectorAll('[data-rad]'), function (el) { if (el.id) $find(el.id); });
-        loadHandlers.forEach(function (handler) { handler(Sys.Application, {}); });
-        if (typeof window.pageLoad === 'function') window.pageLoad(Sys.Application, {});
+        if (typeof window.pageLoad === 'function') window.pageLoad();
     }
     if (document.readyState === 'loading') document.addEventListener('DOMContentLoaded', init); else init();
 })();

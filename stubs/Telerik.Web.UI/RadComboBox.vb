@@ -3,14 +3,12 @@ Namespace Telerik.Web.UI
 
     ''' <summary>
     ''' A select of its Items (ToolTip as title, Sort honoured); with CheckBoxes a multiple select whose selected
-    ''' options are the checked items. The choice posts back; AutoPostBack posts on change and raises SelectedIndexChanged.
+    ''' options are the checked items. The choice posts back; AutoPostBack posts on change.
     ''' The item list (with selected/checked state) is kept in ViewState, so items added by code survive postbacks.
     ''' </summary>
     Public Class RadComboBox
         Inherits RadWebControl
         Implements IPostBackDataHandler
-
-        Private _oldItem As RadComboBoxItem
 
         Public Sub New()
             MyBase.New(HtmlTextWriterTag.Select)
@@ -25,8 +23,6 @@ Namespace Telerik.Web.UI
         Public Property DropDownWidth As Unit
         Public Property MaxHeight As Unit
         Public Property Sort As RadComboBoxSort
-
-        Public Event SelectedIndexChanged As EventHandler(Of RadComboBoxSelectedIndexChangedEventArgs)
 
         ''' <summary>Index of the first selected item; with none selected, 0 (the option a select shows), or -1 if empty or CheckBoxes.</summary>
         Public Property SelectedIndex As Integer
@@ -59,24 +55,6 @@ Namespace Telerik.Web.UI
             Set(value As String)
                 SelectedIndex = Items.IndexOf(FindItemByValue(value))
             End Set
-        End Property
-
-        ''' <summary>Text of the selected item (with CheckBoxes: the checked items' texts, comma-separated); setting it selects the first item with that text.</summary>
-        Public Property Text As String
-            Get
-                If CheckBoxes Then Return String.Join(", ", CheckedItems.Select(Function(item) item.Text))
-                Dim selected = SelectedItem
-                Return If(selected Is Nothing, "", selected.Text)
-            End Get
-            Set(value As String)
-                SelectedIndex = Items.IndexOf(Items.FirstOrDefault(Function(item) item.Text = value))
-            End Set
-        End Property
-
-        Public ReadOnly Property CheckedItems As IList(Of RadComboBoxItem)
-            Get
-                Return Items.Where(Function(item) item.Checked).ToList()
-            End Get
         End Property
 
         Public Function FindItemByValue(value As String) As RadComboBoxItem
@@ -137,21 +115,12 @@ Namespace Telerik.Web.UI
                 Return False
             End If
             Dim value = postCollection(postDataKey)
-            Dim old = SelectedItem
-            If value Is Nothing OrElse (old IsNot Nothing AndAlso old.Value = value) Then Return False
-            Dim found = FindItemByValue(value)
-            If found Is Nothing Then Return False
-            _oldItem = old
-            SelectedIndex = Items.IndexOf(found)
-            Return True
+            Dim found = If(value Is Nothing, Nothing, FindItemByValue(value))
+            If found IsNot Nothing Then SelectedIndex = Items.IndexOf(found)
+            Return False
         End Function
 
         Private Sub RaisePostDataChangedEvent() Implements IPostBackDataHandler.RaisePostDataChangedEvent
-            If Not AutoPostBack Then Return
-            If CausesValidation Then Page.Validate()
-            Dim item = SelectedItem
-            RaiseEvent SelectedIndexChanged(Me, New RadComboBoxSelectedIndexChangedEventArgs(
-                item.Text, item.Value, If(_oldItem Is Nothing, "", _oldItem.Text), If(_oldItem Is Nothing, "", _oldItem.Value)))
         End Sub
 
         Protected Overrides Function SaveViewState() As Object
@@ -176,10 +145,6 @@ Namespace Telerik.Web.UI
         Public Sub New()
         End Sub
 
-        Public Sub New(text As String)
-            Me.Text = text
-        End Sub
-
         Public Sub New(text As String, value As String)
             Me.Text = text
             Me.Value = value
@@ -201,21 +166,5 @@ Namespace Telerik.Web.UI
         None
         Ascending
     End Enum
-
-    Public Class RadComboBoxSelectedIndexChangedEventArgs
-        Inherits EventArgs
-
-        Public Sub New(text As String, value As String, oldText As String, oldValue As String)
-            Me.Text = text
-            Me.Value = value
-            Me.OldText = oldText
-            Me.OldValue = oldValue
-        End Sub
-
-        Public ReadOnly Property Text As String
-        Public ReadOnly Property Value As String
-        Public ReadOnly Property OldText As String
-        Public ReadOnly Property OldValue As String
-    End Class
 
 End Namespace

@@ -65,12 +65,10 @@ Namespace Telerik.Web.UI
     End Class
 
     Public Enum ImageGalleryDisplayAreaMode
-        Image
         Thumbnails
     End Enum
 
     Public Enum RenderMode
-        Classic
         Lightweight
     End Enum
 
