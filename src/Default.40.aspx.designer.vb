@@ -118,7 +118,7 @@ Namespace ASP
             ctrl.ID = "RegularExpressionValidator41"
             ctrl.ControlToValidate = "TOTPDefaultTimeStep"
             ctrl.Display = ValidatorDisplay.None
-            ctrl.ValidationExpression = "\b\d+\b"
+            ctrl.ValidationExpression = "\b\d*[1-9]\d*\b"
             ctrl.ErrorMessage = "Please enter a positive integer value for the TOTP Time Step setting"
             Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 284769, 284, False})
             Return ctrl

@@ -53,6 +53,11 @@ Public Class ClientScriptTests
         driver.FindElement(By.Id("InactivityTimeout")).Clear()
         driver.FindElement(By.Id("InactivityTimeout")).SendKeys("ten")
         Assert.Contains("Please enter a positive integer value for the Inactivity Time Out field", SaveRefusal())
+        ' Zero is no time step.
+        ShowTab("Authentication Options")
+        driver.FindElement(By.Id("TOTPDefaultTimeStep")).Clear()
+        driver.FindElement(By.Id("TOTPDefaultTimeStep")).SendKeys("0")
+        Assert.Contains("Please enter a positive integer value for the TOTP Time Step setting", SaveRefusal())
     End Sub
 
     <Fact>
