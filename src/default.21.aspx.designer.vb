@@ -485,7 +485,7 @@ Partial Public Class admin_systemsettings_default_aspx
         Dim item As New Global.Telerik.Web.UI.RadComboBoxItem()
         item.ApplyStyleSheetSkin(Me)
         item.Text = "3.5 MB"
-        item.Value = "3548"
+        item.Value = "3584"
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = item
         traceData(1) = Nothing
@@ -563,8 +563,8 @@ Partial Public Class admin_systemsettings_default_aspx
         __ctrl.Add(item2560)
         Dim item3072 As Global.Telerik.Web.UI.RadComboBoxItem = __BuildControl__control693()
         __ctrl.Add(item3072)
-        Dim item3548 As Global.Telerik.Web.UI.RadComboBoxItem = __BuildControl__control694()
-        __ctrl.Add(item3548)
+        Dim item3584 As Global.Telerik.Web.UI.RadComboBoxItem = __BuildControl__control694()
+        __ctrl.Add(item3584)
         item4096 = __BuildControl__control695()
         __ctrl.Add(item4096)
         item4608 = __BuildControl__control696()
