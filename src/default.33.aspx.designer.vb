@@ -174,7 +174,7 @@ Partial Public Class admin_systemsettings_default_aspx
 
         __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.ID = "SyslogServer"
-        __ctrl.MaxLength = CType(100, Integer)
+        __ctrl.MaxLength = 100
         __ctrl.Width = New Global.System.Web.UI.WebControls.Unit(170, Global.System.Web.UI.WebControls.UnitType.Pixel)
 
 
@@ -224,7 +224,7 @@ Partial Public Class admin_systemsettings_default_aspx
 
         __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.ID = "SyslogServerPort"
-        __ctrl.MaxLength = CType(100, Integer)
+        __ctrl.MaxLength = 100
         __ctrl.Width = New Global.System.Web.UI.WebControls.Unit(170, Global.System.Web.UI.WebControls.UnitType.Pixel)
         __ctrl.Text = "514"
 
@@ -274,7 +274,7 @@ Partial Public Class admin_systemsettings_default_aspx
 
         __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.ID = "SyslogDateFormat"
-        __ctrl.MaxLength = CType(50, Integer)
+        __ctrl.MaxLength = 50
         __ctrl.Width = New Global.System.Web.UI.WebControls.Unit(170, Global.System.Web.UI.WebControls.UnitType.Pixel)
 
 
@@ -554,7 +554,7 @@ Partial Public Class admin_systemsettings_default_aspx
 
         __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.ID = "ProxyServer"
-        __ctrl.MaxLength = CType(100, Integer)
+        __ctrl.MaxLength = 100
         __ctrl.Width = New Global.System.Web.UI.WebControls.Unit(170, Global.System.Web.UI.WebControls.UnitType.Pixel)
 
 
@@ -605,7 +605,7 @@ Partial Public Class admin_systemsettings_default_aspx
 
         __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.ID = "ProxyUserName"
-        __ctrl.MaxLength = CType(100, Integer)
+        __ctrl.MaxLength = 100
         __ctrl.Width = New Global.System.Web.UI.WebControls.Unit(170, Global.System.Web.UI.WebControls.UnitType.Pixel)
 
 
@@ -657,7 +657,7 @@ Partial Public Class admin_systemsettings_default_aspx
 
         __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.ID = "ProxyPassword"
-        __ctrl.MaxLength = CType(100, Integer)
+        __ctrl.MaxLength = 100
         __ctrl.Width = New Global.System.Web.UI.WebControls.Unit(170, Global.System.Web.UI.WebControls.UnitType.Pixel)
         __ctrl.TextMode = Global.System.Web.UI.WebControls.TextBoxMode.Password
         __ctrl.AutoCompleteType = Global.System.Web.UI.WebControls.AutoCompleteType.Disabled
@@ -704,7 +704,7 @@ Partial Public Class admin_systemsettings_default_aspx
         __ctrl.ImageUrl = "~/images/zoomin.png"
         __ctrl.ImageAlign = Global.System.Web.UI.WebControls.ImageAlign.AbsMiddle
         __ctrl.ToolTip = "Click to toggle password visibility"
-        __ctrl.TabIndex = CType(101, Short)
+        __ctrl.TabIndex = 101
         __ctrl.CausesValidation = False
 
 
@@ -771,7 +771,7 @@ Partial Public Class admin_systemsettings_default_aspx
         __ctrl.ID = "XForwardedAddresses"
         __ctrl.Width = New Global.System.Web.UI.WebControls.Unit(1050, Global.System.Web.UI.WebControls.UnitType.Pixel)
         __ctrl.TextMode = Global.System.Web.UI.WebControls.TextBoxMode.MultiLine
-        __ctrl.Rows = CType(7, Integer)
+        __ctrl.Rows = 7
 
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 248950, 112, False})

@@ -13,7 +13,7 @@ Partial Public Class admin_systemsettings_default_aspx
         Dim result As RegularExpressionValidator
         Dim validator As New RegularExpressionValidator()
         RegularExpressionValidator27 = validator
-        validator.ApplyStyleSheetSkin(CType(Me, Page))
+        validator.ApplyStyleSheetSkin(Me)
         validator.ID = "RegularExpressionValidator27"
         validator.ControlToValidate = "MobileBrutForceAttempts"
         validator.Display = ValidatorDisplay.None
@@ -52,7 +52,7 @@ Partial Public Class admin_systemsettings_default_aspx
         Dim result As RegularExpressionValidator
         Dim validator As New RegularExpressionValidator()
         RegularExpressionValidator28 = validator
-        validator.ApplyStyleSheetSkin(CType(Me, Page))
+        validator.ApplyStyleSheetSkin(Me)
         validator.ID = "RegularExpressionValidator28"
         validator.ControlToValidate = "PasswordGenComplianceRetries"
         validator.Display = ValidatorDisplay.None
@@ -91,7 +91,7 @@ Partial Public Class admin_systemsettings_default_aspx
         Dim result As RegularExpressionValidator
         Dim validator As New RegularExpressionValidator()
         RegularExpressionValidator29 = validator
-        validator.ApplyStyleSheetSkin(CType(Me, Page))
+        validator.ApplyStyleSheetSkin(Me)
         validator.ID = "RegularExpressionValidator29"
         validator.ControlToValidate = "DelayPasswordResetTasks"
         validator.Display = ValidatorDisplay.None
@@ -130,7 +130,7 @@ Partial Public Class admin_systemsettings_default_aspx
         Dim result As RegularExpressionValidator
         Dim validator As New RegularExpressionValidator()
         RegularExpressionValidator53 = validator
-        validator.ApplyStyleSheetSkin(CType(Me, Page))
+        validator.ApplyStyleSheetSkin(Me)
         validator.ID = "RegularExpressionValidator53"
         validator.ControlToValidate = "PurgeFailedResetHistory"
         validator.Display = ValidatorDisplay.None
@@ -169,7 +169,7 @@ Partial Public Class admin_systemsettings_default_aspx
         Dim result As RegularExpressionValidator
         Dim validator As New RegularExpressionValidator()
         RegularExpressionValidator30 = validator
-        validator.ApplyStyleSheetSkin(CType(Me, Page))
+        validator.ApplyStyleSheetSkin(Me)
         validator.ID = "RegularExpressionValidator30"
         validator.ControlToValidate = "SecurityGroupSyncPause"
         validator.Display = ValidatorDisplay.None
@@ -208,7 +208,7 @@ Partial Public Class admin_systemsettings_default_aspx
         Dim result As RegularExpressionValidator
         Dim validator As New RegularExpressionValidator()
         RegularExpressionValidator31 = validator
-        validator.ApplyStyleSheetSkin(CType(Me, Page))
+        validator.ApplyStyleSheetSkin(Me)
         validator.ID = "RegularExpressionValidator31"
         validator.ControlToValidate = "PingPacketSize"
         validator.Display = ValidatorDisplay.None
@@ -247,7 +247,7 @@ Partial Public Class admin_systemsettings_default_aspx
         Dim result As RegularExpressionValidator
         Dim validator As New RegularExpressionValidator()
         RegularExpressionValidator37 = validator
-        validator.ApplyStyleSheetSkin(CType(Me, Page))
+        validator.ApplyStyleSheetSkin(Me)
         validator.ID = "RegularExpressionValidator37"
         validator.ControlToValidate = "OpenTimeout"
         validator.Display = ValidatorDisplay.None
@@ -286,7 +286,7 @@ Partial Public Class admin_systemsettings_default_aspx
         Dim result As RegularExpressionValidator
         Dim validator As New RegularExpressionValidator()
         RegularExpressionValidator38 = validator
-        validator.ApplyStyleSheetSkin(CType(Me, Page))
+        validator.ApplyStyleSheetSkin(Me)
         validator.ID = "RegularExpressionValidator38"
         validator.ControlToValidate = "OperationTimeout"
         validator.Display = ValidatorDisplay.None
@@ -325,7 +325,7 @@ Partial Public Class admin_systemsettings_default_aspx
         Dim result As RegularExpressionValidator
         Dim validator As New RegularExpressionValidator()
         RegularExpressionValidator49 = validator
-        validator.ApplyStyleSheetSkin(CType(Me, Page))
+        validator.ApplyStyleSheetSkin(Me)
         validator.ID = "RegularExpressionValidator49"
         validator.ControlToValidate = "HeaderColumnPadding"
         validator.Display = ValidatorDisplay.None
@@ -364,7 +364,7 @@ Partial Public Class admin_systemsettings_default_aspx
         Dim result As RegularExpressionValidator
         Dim validator As New RegularExpressionValidator()
         RegularExpressionValidator50 = validator
-        validator.ApplyStyleSheetSkin(CType(Me, Page))
+        validator.ApplyStyleSheetSkin(Me)
         validator.ID = "RegularExpressionValidator50"
         validator.ControlToValidate = "AuditArchiveActiveRows"
         validator.Display = ValidatorDisplay.None
@@ -403,7 +403,7 @@ Partial Public Class admin_systemsettings_default_aspx
         Dim result As RegularExpressionValidator
         Dim validator As New RegularExpressionValidator()
         RegularExpressionValidator51 = validator
-        validator.ApplyStyleSheetSkin(CType(Me, Page))
+        validator.ApplyStyleSheetSkin(Me)
         validator.ID = "RegularExpressionValidator51"
         validator.ControlToValidate = "PauseADLoginError"
         validator.Display = ValidatorDisplay.None
@@ -442,7 +442,7 @@ Partial Public Class admin_systemsettings_default_aspx
         Dim result As RequiredFieldValidator
         Dim validator As New RequiredFieldValidator()
         RequiredFieldValidator4 = validator
-        validator.ApplyStyleSheetSkin(CType(Me, Page))
+        validator.ApplyStyleSheetSkin(Me)
         validator.ID = "RequiredFieldValidator4"
         validator.ControlToValidate = "ManagedHostOfflineDays"
         validator.Display = ValidatorDisplay.None
@@ -480,7 +480,7 @@ Partial Public Class admin_systemsettings_default_aspx
         Dim result As RequiredFieldValidator
         Dim validator As New RequiredFieldValidator()
         RequiredFieldValidator5 = validator
-        validator.ApplyStyleSheetSkin(CType(Me, Page))
+        validator.ApplyStyleSheetSkin(Me)
         validator.ID = "RequiredFieldValidator5"
         validator.ControlToValidate = "UnmanagedHostOfflineDays"
         validator.Display = ValidatorDisplay.None
@@ -518,7 +518,7 @@ Partial Public Class admin_systemsettings_default_aspx
         Dim result As RequiredFieldValidator
         Dim validator As New RequiredFieldValidator()
         RequiredFieldValidator21 = validator
-        validator.ApplyStyleSheetSkin(CType(Me, Page))
+        validator.ApplyStyleSheetSkin(Me)
         validator.ID = "RequiredFieldValidator21"
         validator.ControlToValidate = "HBPingRequests"
         validator.Display = ValidatorDisplay.None
@@ -556,7 +556,7 @@ Partial Public Class admin_systemsettings_default_aspx
         Dim result As RequiredFieldValidator
         Dim validator As New RequiredFieldValidator()
         RequiredFieldValidator22 = validator
-        validator.ApplyStyleSheetSkin(CType(Me, Page))
+        validator.ApplyStyleSheetSkin(Me)
         validator.ID = "RequiredFieldValidator22"
         validator.ControlToValidate = "HBPingTimeout"
         validator.Display = ValidatorDisplay.None
@@ -594,7 +594,7 @@ Partial Public Class admin_systemsettings_default_aspx
         Dim result As RequiredFieldValidator
         Dim validator As New RequiredFieldValidator()
         RequiredFieldValidator23 = validator
-        validator.ApplyStyleSheetSkin(CType(Me, Page))
+        validator.ApplyStyleSheetSkin(Me)
         validator.ID = "RequiredFieldValidator23"
         validator.ControlToValidate = "HBOpenPortTimeout"
         validator.Display = ValidatorDisplay.None
@@ -632,7 +632,7 @@ Partial Public Class admin_systemsettings_default_aspx
         Dim result As RequiredFieldValidator
         Dim validator As New RequiredFieldValidator()
         RequiredFieldValidator24 = validator
-        validator.ApplyStyleSheetSkin(CType(Me, Page))
+        validator.ApplyStyleSheetSkin(Me)
         validator.ID = "RequiredFieldValidator24"
         validator.ControlToValidate = "PrivatePasswordListTitle"
         validator.Display = ValidatorDisplay.None
@@ -670,7 +670,7 @@ Partial Public Class admin_systemsettings_default_aspx
         Dim result As RegularExpressionValidator
         Dim validator As New RegularExpressionValidator()
         RegularExpressionValidator32 = validator
-        validator.ApplyStyleSheetSkin(CType(Me, Page))
+        validator.ApplyStyleSheetSkin(Me)
         validator.ID = "RegularExpressionValidator32"
         validator.ControlToValidate = "ManagedHostOfflineDays"
         validator.Display = ValidatorDisplay.None
@@ -709,7 +709,7 @@ Partial Public Class admin_systemsettings_default_aspx
         Dim result As RegularExpressionValidator
         Dim validator As New RegularExpressionValidator()
         RegularExpressionValidator33 = validator
-        validator.ApplyStyleSheetSkin(CType(Me, Page))
+        validator.ApplyStyleSheetSkin(Me)
         validator.ID = "RegularExpressionValidator33"
         validator.ControlToValidate = "UnmanagedHostOfflineDays"
         validator.Display = ValidatorDisplay.None

@@ -268,7 +268,7 @@ Partial Public Class admin_systemsettings_default_aspx
     Private Function __BuildControlRadCodeBlock2() As Global.Telerik.Web.UI.RadCodeBlock
         Dim codeBlock As New Global.Telerik.Web.UI.RadCodeBlock()
         RadCodeBlock2 = codeBlock
-        CType(codeBlock, Control).ID = "RadCodeBlock2"
+        codeBlock.ID = "RadCodeBlock2"
         Dim literal As LiteralControl = __BuildControl__control1351()
         Dim parser As IParserAccessor = codeBlock
         parser.AddParsedSubObject(literal)

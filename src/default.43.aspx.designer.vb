@@ -99,8 +99,7 @@ Partial Public Class admin_systemsettings_default_aspx
 
     <System.Diagnostics.DebuggerNonUserCode>
     Public Overrides Function GetTypeHashCode() As Integer
-        Dim result As Integer = -267866064
-        Return result
+        Return -267866064
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
