@@ -3,7 +3,7 @@ Option Explicit On
 
 ' The builders of the Password List Options tab's template and copy/move settings (their markup
 ' is default.aspx), called from __BuildControlPasswordListOptionsPage; __BuildControl__control1019
-' (the items of RestrictUserSearchToCommonGroups) is called from systemsettings_default.aspx.designer.vb.
+' (the items of RestrictUserSearchToCommonGroups) is called from Default.PasswordListCreationAndDisplay.vb.
 Namespace ASP
 Partial Public Class admin_systemsettings_default_aspx
     Inherits Global.admin_systemsettings_default
